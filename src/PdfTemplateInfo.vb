@@ -1,0 +1,3 @@
+Public Class PdfTemplateInfo
+
+End Class
