@@ -199,6 +199,7 @@ Partial Class ApplicationMain
         '
         'GvPreviewData
         '
+        Me.GvPreviewData.AllowUserToAddRows = False
         Me.GvPreviewData.AllowUserToResizeRows = False
         Me.GvPreviewData.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCellsExceptHeader
         Me.GvPreviewData.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
