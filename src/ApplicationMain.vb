@@ -31,15 +31,15 @@ Public Class ApplicationMain
 
     Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
 
-        DoIt()
+        GeneratePdfFiles()
 
-        ' This is reached only after DoIt returns, so an exception during generation skips the
-        ' message.
+        ' This is reached only after GeneratePdfFiles returns, so an exception during generation
+        ' skips the message.
         MsgBox("Pdf generation is now complete", MsgBoxStyle.Information, "Done")
 
     End Sub
 
-    Private Sub DoIt()
+    Private Sub GeneratePdfFiles()
         Dim ProcessDelimiter As String
         Dim BaseFilename As String
 
