@@ -40,14 +40,7 @@ Public Class ApplicationMain
     End Sub
 
     Private Sub GeneratePdfFiles()
-        Dim ProcessDelimiter As String
         Dim BaseFilename As String
-
-        If Not String.IsNullOrEmpty(txtDelimiter.Text.Trim) Then
-            ProcessDelimiter = txtDelimiter.Text.Trim
-        Else
-            ProcessDelimiter = ";"
-        End If
 
         If Not String.IsNullOrEmpty(txtBaseFileName.Text.Trim) Then
             BaseFilename = txtBaseFileName.Text.Trim
